@@ -2,7 +2,7 @@ Public Class Form1
 
     Private Sub btnOK_Click(sender As System.Object, e As System.EventArgs) Handles btnOK.Click
         'Enter a letter grade.  Determine the letter grade.
-        Select Case txtLetterGrade.Text
+        Select Case txtLetterGrade.Text.Trim()
             Case "A", "a"
                 txtScore.Text = "90+"
             Case "B", "b"
@@ -14,8 +14,7 @@ Public Class Form1
             Case "F", "f"
                 txtScore.Text = "59 or below"
             Case Else
-                ' Empty text, surrounding spaces or any other input land here, and txtScore keeps
-                ' whatever it showed before.
+                txtScore.Text = ""
                 MessageBox.Show("Invalid Letter Grade", "Invalid Letter Grade")
         End Select
 
